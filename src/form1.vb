@@ -7,6 +7,7 @@ Public Class form1
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
+        Randomize()
 
     End Sub
 

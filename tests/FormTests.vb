@@ -50,6 +50,17 @@ Public Class FormTests
                 Next
                 Assert.Equal(total.ToString(), form.Controls("h1").Text)
             Next
+            ' Each start draws anew: Rnd(-1) puts the generator back to one fixed state, and a new
+            ' form's first draw from that state must not repeat the older form's.
+            Dim digits = Function(f As form1) String.Concat(Enumerable.Range(1, 7).Select(Function(i) f.Controls("t" & i).Text))
+            Rnd(-1)
+            Click(form, "Button1")
+            Dim before = digits(form)
+            Rnd(-1)
+            Using again = Shown()
+                Click(again, "Button1")
+                Assert.NotEqual(before, digits(again))
+            End Using
         End Using
     End Sub
 
